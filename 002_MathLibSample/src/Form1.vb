@@ -126,26 +126,32 @@ Public Class Form1
                 Dim Sline As String
                 Sline = reader.ReadLine
                 Dim LSA() As String
-                Do While Not IsNothing(Sline)
-                    LSA = Sline.Split(","c)
-                    ' A line with fewer than two comma-separated fields ends the load, so vertices
-                    ' after a blank line are never read.
-                    If LSA.Length < 2 Then Exit Do
-                    BoderLineCount = BoderLineCount + 1
-                    ' The arrays grow by one slot per row, which keeps their length equal to
-                    ' BoderLineCount.
-                    ReDim Preserve BoderLineX(BoderLineCount - 1)
-                    ReDim Preserve BoderLineY(BoderLineCount - 1)
+                Try
+                    Do While Not IsNothing(Sline)
+                        LSA = Sline.Split(","c)
+                        ' A line with fewer than two comma-separated fields ends the load, so vertices
+                        ' after a blank line are never read.
+                        If LSA.Length < 2 Then Exit Do
+                        ' Both values are parsed before the row is counted, so a row that is not a
+                        ' number adds no vertex.
+                        Dim X As Double = Double.Parse(LSA(0))
+                        Dim Y As Double = Double.Parse(LSA(1))
+                        BoderLineCount = BoderLineCount + 1
+                        ' The arrays grow by one slot per row, which keeps their length equal to
+                        ' BoderLineCount.
+                        ReDim Preserve BoderLineX(BoderLineCount - 1)
+                        ReDim Preserve BoderLineY(BoderLineCount - 1)
 
-                    '境界線の座標データを配列にセット
-                    BoderLineX(BoderLineCount - 1) = Double.Parse(LSA(0))
-                    BoderLineY(BoderLineCount - 1) = Double.Parse(LSA(1))
+                        '境界線の座標データを配列にセット
+                        BoderLineX(BoderLineCount - 1) = X
+                        BoderLineY(BoderLineCount - 1) = Y
 
-                    Sline = reader.ReadLine
-                Loop
-
-                '後片付け
-                reader.Close()
+                        Sline = reader.ReadLine
+                    Loop
+                Finally
+                    '後片付け
+                    reader.Close()
+                End Try
                 reader = Nothing
             End If
         End With

@@ -74,6 +74,7 @@ Public Class Form1Tests
             CType(Find(button), Button).PerformClick()
         Finally
             timer.Dispose()
+            IO.File.Open(path, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None).Dispose()
             IO.File.Delete(path)
         End Try
         Assert.True(answered)
@@ -127,6 +128,8 @@ Public Class Form1Tests
         AssertNumbers({12}, Run("Button7", {}, {}, {"TFA"}))
         LoadRegion("Button6", "0,0", "2,0", "0,2")
         AssertNumbers({2}, Run("Button7", {}, {}, {"TFA"}))
+        Assert.Throws(Of FormatException)(Sub() LoadRegion("Button6", "1,1", "3,1", "3,3", "1,3", "x,y"))
+        AssertNumbers({4}, Run("Button7", {}, {}, {"TFA"}))
     End Sub
 
     <Fact>
