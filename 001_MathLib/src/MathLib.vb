@@ -26,11 +26,11 @@ Public Class MathLib
 
         Dim L1, Ta, Tb As Integer
         Dim SameY, SameResult As Double
-        Dim PY1 As Integer
+        Dim CrossCount As Integer
 
 
         PointInclude = False
-        PY1 = 0
+        CrossCount = 0
         For L1 = 0 To Cnt - 1
             If L1 <> Cnt - 1 Then
                 Ta = L1
@@ -66,14 +66,14 @@ Public Class MathLib
             If ((X(Ta) <= PX And X(Tb) > PX) Or (X(Tb) <= PX And X(Ta) > PX)) Then
                 If GetPointCoordinate(X(Ta), Y(Ta), X(Tb), Y(Tb), True, PX, SameResult) Then
                     If SameResult <= PY Then
-                        PY1 = PY1 + 1
+                        CrossCount = CrossCount + 1
                     End If
                 End If
             End If
         Next L1
 
         ' An odd number of edge crossings at or below the point means inside.
-        If (PY1 Mod 2) = 1 Then
+        If (CrossCount Mod 2) = 1 Then
             PointInclude = True
         End If
     End Function
